@@ -500,6 +500,7 @@ Partial Class Form1
         Me.CmbxBFYILLARI.Location = New System.Drawing.Point(154, 82)
         Me.CmbxBFYILLARI.Name = "CmbxBFYILLARI"
         Me.CmbxBFYILLARI.Size = New System.Drawing.Size(121, 32)
+        Me.CmbxBFYILLARI.Sorted = True
         Me.CmbxBFYILLARI.TabIndex = 113
         '
         'ToolTip1
