@@ -169,10 +169,10 @@ Public Class Form1
                         ' different field count shifts every row after it.
                         If (SAY Mod 6) = 0 Then
                             SR += 1 : MT = 1
-                            IMO_PUO(SR, MT) = Str(currentField)
+                            IMO_PUO(SR, MT) = Val(currentField)
                         Else
                             MT += 1
-                            IMO_PUO(SR, MT) = Str(currentField)
+                            IMO_PUO(SR, MT) = Val(currentField)
                         End If
                         SAY += 1
                     Next
@@ -235,8 +235,8 @@ Public Class Form1
         End Using
         ILCEADET = SR : SAY = 0 : MT = 0 : SR = 0
         If ILCEM > ILCEADET Or ILCEM < 1 Then ILCEM = 1
-        If CmbxIlceler.Items.Count > ILCEM Then
-            CmbxIlceler.SelectedIndex = Int(ILCEM)
+        If CmbxIlceler.Items.Count >= ILCEM Then
+            CmbxIlceler.SelectedIndex = Int(ILCEM) - 1
         Else
             If CmbxIlceler.Items.Count > 0 Then CmbxIlceler.SelectedIndex = 0
         End If

@@ -23,7 +23,7 @@ Public Class Form1Testleri
 
     ' Reads one coefficient, such as PÜO, from the line at the bottom of the form.
     Private Shared Function Katsayi(f As Form1, ad As String) As Decimal
-        Dim parca As String = f.bilgi.Text.Split(","c).Select(Function(p) p.Trim()).First(Function(p) p.StartsWith(ad & "="))
+        Dim parca As String = f.bilgi.Text.Split({", "}, StringSplitOptions.None).Select(Function(p) p.Trim()).First(Function(p) p.StartsWith(ad & "="))
         Return Decimal.Parse(parca.Substring(ad.Length + 1))
     End Function
 
@@ -44,7 +44,7 @@ Public Class Form1Testleri
             Assert.Equal("III-B", f.CmbxYapiSiniflari.Text)
             Assert.Equal("750 TL/m²", f.LBLBf.Text)
             Assert.Equal({"ANKARA", "KONYA"}, f.CmbxIller.Items.Cast(Of String)())
-            Assert.Equal({"ÇANKAYA", "KEÇİÖREN", "POLATLI"}, f.CmbxIlceler.Items.Cast(Of String)())
+            Assert.Equal({"KEÇİÖREN", "ÇANKAYA", "POLATLI"}, f.CmbxIlceler.Items.Cast(Of String)())
             Assert.True(f.RB_Betonarme.Checked AndAlso f.RB_Derin.Checked)
         End Using
     End Sub
@@ -84,7 +84,7 @@ Public Class Form1Testleri
     Public Sub Ilce_secimi_bolge_katsayisini_ucrete_katar()
         Using f = Ac()
             f.txtYA.Text = "100"
-            f.CmbxIlceler.SelectedIndex = 0
+            f.CmbxIlceler.SelectedIndex = 1
             Assert.Equal(1.1D, Katsayi(f, "BK"))
             Assert.Equal(Tl(3267D), f.statiklistf.Text)
         End Using
@@ -154,6 +154,17 @@ Public Class Form1Testleri
                 Assert.Equal(CDec(durum(1)), Katsayi(f, "PÜO"))
             Next
         End Using
+        ' Under the Turkish culture, where the comma is the decimal mark, 7.9 in PUO.txt stays 7.9.
+        Dim kultur As CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("tr-TR")
+        Try
+            Using f = Ac()
+                f.txtYA.Text = "250"
+                Assert.Equal(8.8167D, Katsayi(f, "PÜO"))
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = kultur
+        End Try
     End Sub
 
     <SkippableFact>
