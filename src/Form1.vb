@@ -308,10 +308,9 @@ Public Class Form1
         ENBST = 0
         SBK = 0
         ENB3K = 0
-        ' This treats combo index + 1 as the BF row. That holds only while the price file has no
-        ' blank lines before the chosen class, because blank rows are skipped when the combo is
-        ' filled.
-        Dim YSNO As String = BF(CmbxYapiSiniflari.SelectedIndex + 1, 1)
+        ' The class is read from the combo itself, as blank rows of the price file are skipped
+        ' when the combo is filled and so do not match its index.
+        Dim YSNO As String = CmbxYapiSiniflari.SelectedItem.ToString()
         Dim IKIPOS As Integer = InStr(YSNO, "-")
         Dim YSKAT As String
         If IKIPOS > 1 Then

@@ -58,6 +58,9 @@ Public Class Form1Testleri
             Assert.Equal("600 TL/m²", f.LBLBf.Text)
             Assert.StartsWith("2025 Yılında", f.bilgi.Text)
             Assert.Equal(Tl(2376D), f.statiklistf.Text)
+            ' The 2025 file has blank lines between the class groups.
+            f.CmbxYapiSiniflari.SelectedIndex = 8
+            Assert.Equal(9.5D, Katsayi(f, "PÜO"))
         End Using
     End Sub
 
