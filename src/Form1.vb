@@ -253,9 +253,9 @@ Public Class Form1
         ' Load sets checkboxes and combo indexes before the PUO table is read, and each of those
         ' fires this method. This guard keeps it from running on an empty table.
         If Not FormYuklendi OrElse CmbxYapiSiniflari.SelectedIndex = -1 OrElse CmbxBFYILLARI.SelectedIndex = -1 Then Exit Sub
-        Dim YapiAlani, BirimFiyat, PUO, KarGiderKatsayi, PACD As Decimal
+        Dim YapiAlani, BirimFiyat, PUO, HizmetBolumleriKatsayisi, YapiSistemiKatsayisi As Decimal
         Dim IMHO As Decimal = 0.75
-        Dim HizmetBedeli, BK As Decimal
+        Dim ProjeAdediKatsayisi, BK As Decimal
         ' With Val, "120,5" reads as 120. Text that is not a number reads as 0 and is stopped by
         ' the check below.
         YapiAlani = Val(txtYA.Text)
@@ -273,67 +273,67 @@ Public Class Form1
 
         ' The service shares add up; all five together give 1.6. With none ticked the coefficient
         ' is 0, so the list price is 0.
-        If cbxONERI.Checked = True Then KarGiderKatsayi += 0.1D
-        If cbxONPROJE.Checked = True Then KarGiderKatsayi += 0.15D
-        If cbxUYGULAMAPROJESI.Checked = True Then KarGiderKatsayi += 0.6D
-        If cbxMETRAJ.Checked = True Then KarGiderKatsayi += 0.15D
-        If cbxFenniMesuliyet.Checked = True Then KarGiderKatsayi += 0.6D
+        If cbxONERI.Checked = True Then HizmetBolumleriKatsayisi += 0.1D
+        If cbxONPROJE.Checked = True Then HizmetBolumleriKatsayisi += 0.15D
+        If cbxUYGULAMAPROJESI.Checked = True Then HizmetBolumleriKatsayisi += 0.6D
+        If cbxMETRAJ.Checked = True Then HizmetBolumleriKatsayisi += 0.15D
+        If cbxFenniMesuliyet.Checked = True Then HizmetBolumleriKatsayisi += 0.6D
 
-        Dim ENB3K, ENBST, DURUM As Integer
-        Dim SHB, SBK As Double
+        Dim UstAlan, AltAlan, DURUM As Integer
+        Dim AltPUO, UstPUO As Double
 
         Dim YSK As Integer = 0
         ' The two groups add up to a sum: masonry 1, concrete 2, steel 3, plus shallow 1 or deep
         ' 2. A sum of 2–3 gives 1.0, 4 gives 1.1 and 5 gives 1.2. For example, steel on deep is 5,
-        ' so 1.2. With no button checked PACD stays 0 and the price comes out 0.
+        ' so 1.2. With no button checked YapiSistemiKatsayisi stays 0 and the price comes out 0.
         If RB_Kagir.Checked = True Then YSK += 1
         If RB_Betonarme.Checked = True Then YSK += 2
         If RB_Celik.Checked = True Then YSK += 3
         If RB_Yüzeysel.Checked = True Then YSK += 1
         If RB_Derin.Checked = True Then YSK += 2
-        If YSK > 0 And YSK < 4 Then PACD = 1
-        If YSK = 4 Then PACD = 1.1
-        If YSK = 5 Then PACD = 1.2
+        If YSK > 0 And YSK < 4 Then YapiSistemiKatsayisi = 1
+        If YSK = 4 Then YapiSistemiKatsayisi = 1.1
+        If YSK = 5 Then YapiSistemiKatsayisi = 1.2
 
 
         Dim PROJEADET As Integer = Val(txtPROJEADET.Text)
         ' From the fourth project on, each extra project adds 0.15. For example, 5 projects give
         ' 1.75 + 0.3 = 2.05.
-        If PROJEADET <= 1 Then HizmetBedeli = 1
-        If PROJEADET = 2 Then HizmetBedeli = 1.5
-        If PROJEADET = 3 Then HizmetBedeli = 1.75
-        If PROJEADET > 3 Then HizmetBedeli = 1.75D + (0.15D * (PROJEADET - 3))
+        If PROJEADET <= 1 Then ProjeAdediKatsayisi = 1
+        If PROJEADET = 2 Then ProjeAdediKatsayisi = 1.5
+        If PROJEADET = 3 Then ProjeAdediKatsayisi = 1.75
+        If PROJEADET > 3 Then ProjeAdediKatsayisi = 1.75D + (0.15D * (PROJEADET - 3))
 
-        SHB = 0
-        ENBST = 0
-        SBK = 0
-        ENB3K = 0
+        AltPUO = 0
+        AltAlan = 0
+        UstPUO = 0
+        UstAlan = 0
         ' The class is read from the combo itself, as blank rows of the price file are skipped
         ' when the combo is filled and so do not match its index.
         Dim YSNO As String = CmbxYapiSiniflari.SelectedItem.ToString()
-        Dim IKIPOS As Integer = InStr(YSNO, "-")
+        Dim TireYeri As Integer = InStr(YSNO, "-")
         Dim YSKAT As String
-        If IKIPOS > 1 Then
-            YSKAT = Mid(YSNO, 1, IKIPOS - 1)
+        If TireYeri > 1 Then
+            YSKAT = Mid(YSNO, 1, TireYeri - 1)
         Else
             YSKAT = ""
         End If
-        Dim Kat0bDUS As Integer
+        Dim PUOSutunu As Integer
         ' Picks the PUO.txt column for the class: I→2, II→3, III→4, IV→5, V→6. Column 1 holds the
         ' area. Any other prefix uses column 4, the same as III.
         Select Case YSKAT
             Case "I"
-                Kat0bDUS = 2
+                PUOSutunu = 2
             Case "II"
-                Kat0bDUS = 3
+                PUOSutunu = 3
             Case "III"
-                Kat0bDUS = 4
+                PUOSutunu = 4
             Case "IV"
-                Kat0bDUS = 5
+                PUOSutunu = 5
             Case "V"
-                Kat0bDUS = 6
+                PUOSutunu = 6
             Case Else
-                Kat0bDUS = 4
+                PUOSutunu = 4
         End Select
         DURUM = 0
         ' PUO.txt must be sorted by ascending area in column 1. DURUM 2 is an exact hit. DURUM 1
@@ -342,38 +342,38 @@ Public Class Form1
         ' so the interpolation starts from (0, 0).
         For HKI As Integer = 1 To Val(StatikList.Text)
             If Val(IMO_PUO(HKI, 1)) = Val(YapiAlani) Then 'ÖZEL DURUM HİÇBİR TAŞMA YOK
-                PUO = Val(IMO_PUO(HKI, Kat0bDUS))
+                PUO = Val(IMO_PUO(HKI, PUOSutunu))
                 DURUM = 2
                 Exit For
             ElseIf Val(IMO_PUO(HKI, 1)) > Val(YapiAlani) And DURUM = 0 Then '01 TAŞMA SIFIRA BÖLÜNME HATASI DÜZELTİLDİ
-                ENB3K = Val(IMO_PUO(HKI, 1)) : ENBST = Val(IMO_PUO(HKI - 1, 1)) : SHB = Val(IMO_PUO(HKI - 1, Kat0bDUS)) : SBK = Val(IMO_PUO(HKI, Kat0bDUS)) : DURUM = 1
+                UstAlan = Val(IMO_PUO(HKI, 1)) : AltAlan = Val(IMO_PUO(HKI - 1, 1)) : AltPUO = Val(IMO_PUO(HKI - 1, PUOSutunu)) : UstPUO = Val(IMO_PUO(HKI, PUOSutunu)) : DURUM = 1
             End If
         Next
-        If DURUM = 1 AndAlso ENB3K - ENBST <> 0 Then
+        If DURUM = 1 AndAlso UstAlan - AltAlan <> 0 Then
             ' Straight-line interpolation between the two table rows around the area. For example,
             ' rows 100→12 and 200→10 with an area of 150 give 12 + (−2/100)·50 = 11.
-            PUO = SHB + (SBK - SHB) / (ENB3K - ENBST) * (Val(YapiAlani) - ENBST)
+            PUO = AltPUO + (UstPUO - AltPUO) / (UstAlan - AltAlan) * (Val(YapiAlani) - AltAlan)
         ElseIf DURUM = 0 AndAlso Val(StatikList.Text) > 0 Then
             ' An area above the table's largest area takes the last row's value unchanged.
-            PUO = Val(IMO_PUO(CInt(Val(StatikList.Text)), Kat0bDUS))
+            PUO = Val(IMO_PUO(CInt(Val(StatikList.Text)), PUOSutunu))
         End If
         BK = IMOBK
 
         bilgi.Text = CmbxBFYILLARI.SelectedItem.ToString() & " Yılında " &
                     YapiAlani.ToString & " m² , " &
                     String.Format("{0:f2}", BirimFiyat) & " TL/m², " &
-                     "PYK=" & HizmetBedeli.ToString & " , " &
-                     "YSK=" & PACD.ToString & " , " &
+                     "PYK=" & ProjeAdediKatsayisi.ToString & " , " &
+                     "YSK=" & YapiSistemiKatsayisi.ToString & " , " &
                      "PÜO=" & String.Format("{0:f4}", PUO) & " , " &
                      "IMHO=" & IMHO.ToString & " , " &
-                     "HB=" & KarGiderKatsayi.ToString & " , " &
+                     "HB=" & HizmetBolumleriKatsayisi.ToString & " , " &
                      "BK=" & BK.ToString
 
         ' Worked example: 100 m², unit price 750 with the profit box ticked (600), concrete on
         ' deep foundation (1.1), PÜO 10, IMHO 0.75, one project (1), only the application project
         ' ticked (0.6) and BK 1. That gives 100·600·1.1·10·0.75·1·0.6·1/100 = 2970 TL. PÜO is a
         ' percentage, hence the /100.
-        Dim ListeFiyati As Decimal = YapiAlani * BirimFiyat * PACD * PUO * IMHO * HizmetBedeli * KarGiderKatsayi * BK / 100
+        Dim ListeFiyati As Decimal = YapiAlani * BirimFiyat * YapiSistemiKatsayisi * PUO * IMHO * ProjeAdediKatsayisi * HizmetBolumleriKatsayisi * BK / 100
         statiklistf.Text = String.Format("{0:f2}", ListeFiyati) & " TL"
         statiklistf.Tag = ListeFiyati.ToString
 
