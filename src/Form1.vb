@@ -1,7 +1,7 @@
 Imports Microsoft.VisualBasic.FileIO
 Public Class Form1
     Dim KURULANYER As String = "D:\IMOFIYAT\"
-    Dim nazlim As String
+    Dim SeciliBFDosyasi As String
     Dim BF(100, 10) As String
     Dim GUN(8) As String
     Dim AY(13) As String
@@ -25,7 +25,7 @@ Public Class Form1
         Dim dosyaadi As String = CmbxBFYILLARI.Items(CmbxBFYILLARI.SelectedIndex).ToString().Trim() & "BirimFiyatList.txt"
         Dim dosyayolu As String = KURULANYER & "BIRIMFIYATLAR\" & dosyaadi
         DOSYAOKUYUCU(dosyayolu)
-        nazlim = dosyayolu
+        SeciliBFDosyasi = dosyayolu
         ' Clearing stops rows from a longer file of an earlier year from staying behind.
         Array.Clear(BF, 0, BF.Length)
         CmbxYapiSiniflari.Items.Clear()
@@ -146,8 +146,8 @@ Public Class Form1
             End
         End If
         CmbxBFYILLARI.Items.Clear()
-        For Each PROKLASORU As String In My.Computer.FileSystem.GetFiles(KURULANYER & "BIRIMFIYATLAR", FileIO.SearchOption.SearchTopLevelOnly, "*.txt")
-            Dim BFDOSYADI As String = My.Computer.FileSystem.GetName(PROKLASORU)
+        For Each BFDOSYAYOLU As String In My.Computer.FileSystem.GetFiles(KURULANYER & "BIRIMFIYATLAR", FileIO.SearchOption.SearchTopLevelOnly, "*.txt")
+            Dim BFDOSYADI As String = My.Computer.FileSystem.GetName(BFDOSYAYOLU)
             If Val(Microsoft.VisualBasic.Left(BFDOSYADI.ToString, 4)) > 2000 And BFDOSYADI.Contains("BirimFiyatList") Then CmbxBFYILLARI.Items.Add(Microsoft.VisualBasic.Left(BFDOSYADI, 4))
         Next
         ' Selecting the newest year here fires its handler, which loads the unit prices. Its
@@ -403,11 +403,11 @@ Public Class Form1
         ' Lines are stored from index 1 and SAYARC holds the count. OKUNANVERİ has room for 100
         ' lines.
         SAYARC = 0
-        Dim VeriSatirSayar As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(DOSYANINADI)
-        While Not VeriSatirSayar.EndOfStream
+        Dim VeriOkuyucu As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(DOSYANINADI)
+        While Not VeriOkuyucu.EndOfStream
             SAYARC += 1
-            OKUNANVERİ(SAYARC) = VeriSatirSayar.ReadLine()
+            OKUNANVERİ(SAYARC) = VeriOkuyucu.ReadLine()
         End While
-        VeriSatirSayar.Close()
+        VeriOkuyucu.Close()
     End Sub
 End Class
