@@ -32,20 +32,16 @@ Public Class Form1
         CmbxYS.Items.Clear()
         CmbxBirimFiyat.Items.Clear()
 
-        Dim toplamYS As Integer = SAYARC
-        For Yi As Integer = 1 To toplamYS
+        For Yi As Integer = 1 To SAYARC
             If String.IsNullOrWhiteSpace(OKUNANVERİ(Yi)) Then Continue For
             ' Columns are stored from index 1. Quotes and spaces are trimmed. Column 1 is the
             ' class label and column 2 is its unit price.
             Dim satirParcalari() As String = OKUNANVERİ(Yi).Split(","c)
-            Dim sutun As Integer = 0
             For SUT As Integer = 0 To satirParcalari.Length - 1
-                sutun += 1
-                BF(Yi, sutun) = satirParcalari(SUT).Trim(Chr(34), " "c)
+                BF(Yi, SUT + 1) = satirParcalari(SUT).Trim(Chr(34), " "c)
             Next
         Next
-        Dim bftoplam As Integer = SAYARC
-        For ysYi As Integer = 1 To bftoplam
+        For ysYi As Integer = 1 To SAYARC
             If String.IsNullOrEmpty(BF(ysYi, 1)) Then Continue For
             CmbxYapiSiniflari.Items.Add(BF(ysYi, 1))
             CmbxBirimFiyat.Items.Add(BF(ysYi, 2))
@@ -148,7 +144,7 @@ Public Class Form1
         CmbxBFYILLARI.Items.Clear()
         For Each BFDOSYAYOLU As String In My.Computer.FileSystem.GetFiles(KURULANYER & "BIRIMFIYATLAR", FileIO.SearchOption.SearchTopLevelOnly, "*.txt")
             Dim BFDOSYADI As String = My.Computer.FileSystem.GetName(BFDOSYAYOLU)
-            If Val(Microsoft.VisualBasic.Left(BFDOSYADI.ToString, 4)) > 2000 And BFDOSYADI.Contains("BirimFiyatList") Then CmbxBFYILLARI.Items.Add(Microsoft.VisualBasic.Left(BFDOSYADI, 4))
+            If Val(Microsoft.VisualBasic.Left(BFDOSYADI, 4)) > 2000 And BFDOSYADI.Contains("BirimFiyatList") Then CmbxBFYILLARI.Items.Add(Microsoft.VisualBasic.Left(BFDOSYADI, 4))
         Next
         ' Selecting the newest year here fires its handler, which loads the unit prices. Its
         ' Hesapla call returns early because FormYuklendi is still False.
@@ -205,7 +201,7 @@ Public Class Form1
         End Using
         ILADET = SAY
         If ILIM > ILADET Or ILIM < 1 Then ILIM = 0
-        If CmbxIller.Items.Count > 0 Then CmbxIller.SelectedIndex = Int(ILIM)
+        If CmbxIller.Items.Count > 0 Then CmbxIller.SelectedIndex = ILIM
         SAY = 0 : MT = 0 : SR = 0
         CmbxIlceler.Items.Clear()
         Using ILCEREADER As New TextFieldParser(KURULANYER & "BolgeKatsayilari\" & CmbxIller.Text & ".txt")
@@ -236,7 +232,7 @@ Public Class Form1
         ILCEADET = SR : SAY = 0 : MT = 0 : SR = 0
         If ILCEM > ILCEADET Or ILCEM < 1 Then ILCEM = 1
         If CmbxIlceler.Items.Count >= ILCEM Then
-            CmbxIlceler.SelectedIndex = Int(ILCEM) - 1
+            CmbxIlceler.SelectedIndex = ILCEM - 1
         Else
             If CmbxIlceler.Items.Count > 0 Then CmbxIlceler.SelectedIndex = 0
         End If
@@ -341,21 +337,21 @@ Public Class Form1
         ' area is below the first row, row 0 is used as the lower bound, and it is never filled,
         ' so the interpolation starts from (0, 0).
         For HKI As Integer = 1 To Val(StatikList.Text)
-            If Val(IMO_PUO(HKI, 1)) = Val(YapiAlani) Then 'ÖZEL DURUM HİÇBİR TAŞMA YOK
-                PUO = Val(IMO_PUO(HKI, PUOSutunu))
+            If IMO_PUO(HKI, 1) = YapiAlani Then 'ÖZEL DURUM HİÇBİR TAŞMA YOK
+                PUO = IMO_PUO(HKI, PUOSutunu)
                 DURUM = 2
                 Exit For
-            ElseIf Val(IMO_PUO(HKI, 1)) > Val(YapiAlani) And DURUM = 0 Then '01 TAŞMA SIFIRA BÖLÜNME HATASI DÜZELTİLDİ
-                UstAlan = Val(IMO_PUO(HKI, 1)) : AltAlan = Val(IMO_PUO(HKI - 1, 1)) : AltPUO = Val(IMO_PUO(HKI - 1, PUOSutunu)) : UstPUO = Val(IMO_PUO(HKI, PUOSutunu)) : DURUM = 1
+            ElseIf IMO_PUO(HKI, 1) > YapiAlani And DURUM = 0 Then '01 TAŞMA SIFIRA BÖLÜNME HATASI DÜZELTİLDİ
+                UstAlan = IMO_PUO(HKI, 1) : AltAlan = IMO_PUO(HKI - 1, 1) : AltPUO = IMO_PUO(HKI - 1, PUOSutunu) : UstPUO = IMO_PUO(HKI, PUOSutunu) : DURUM = 1
             End If
         Next
         If DURUM = 1 AndAlso UstAlan - AltAlan <> 0 Then
             ' Straight-line interpolation between the two table rows around the area. For example,
             ' rows 100→12 and 200→10 with an area of 150 give 12 + (−2/100)·50 = 11.
-            PUO = AltPUO + (UstPUO - AltPUO) / (UstAlan - AltAlan) * (Val(YapiAlani) - AltAlan)
+            PUO = AltPUO + (UstPUO - AltPUO) / (UstAlan - AltAlan) * (YapiAlani - AltAlan)
         ElseIf DURUM = 0 AndAlso Val(StatikList.Text) > 0 Then
             ' An area above the table's largest area takes the last row's value unchanged.
-            PUO = Val(IMO_PUO(CInt(Val(StatikList.Text)), PUOSutunu))
+            PUO = IMO_PUO(CInt(Val(StatikList.Text)), PUOSutunu)
         End If
         BK = IMOBK
 
