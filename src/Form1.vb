@@ -231,11 +231,7 @@ Public Class Form1
         End Using
         ILCEADET = SR : SAY = 0 : MT = 0 : SR = 0
         If ILCEM > ILCEADET Or ILCEM < 1 Then ILCEM = 1
-        If CmbxIlceler.Items.Count >= ILCEM Then
-            CmbxIlceler.SelectedIndex = ILCEM - 1
-        Else
-            If CmbxIlceler.Items.Count > 0 Then CmbxIlceler.SelectedIndex = 0
-        End If
+        If CmbxIlceler.Items.Count >= ILCEM Then CmbxIlceler.SelectedIndex = ILCEM - 1
         FormYuklendi = True
         Hesapla()
     End Sub
